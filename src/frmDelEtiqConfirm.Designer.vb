@@ -24,8 +24,8 @@ Partial Class frmDelEtiqConfirm
     Private Sub InitializeComponent()
         Me.pbMessage = New System.Windows.Forms.PictureBox()
         Me.lblMessage = New System.Windows.Forms.Label()
-        Me.bt2Ref = New System.Windows.Forms.Button()
-        Me.bt1Ref = New System.Windows.Forms.Button()
+        Me.btNo = New System.Windows.Forms.Button()
+        Me.btYes = New System.Windows.Forms.Button()
         Me.chkOnlyMyPoste = New System.Windows.Forms.CheckBox()
         CType(Me.pbMessage, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
@@ -54,33 +54,33 @@ Partial Class frmDelEtiqConfirm
     "ctionnés ?"
         Me.lblMessage.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'bt2Ref
+        'btNo
         '
-        Me.bt2Ref.DialogResult = System.Windows.Forms.DialogResult.No
-        Me.bt2Ref.FlatStyle = System.Windows.Forms.FlatStyle.System
-        Me.bt2Ref.Font = New System.Drawing.Font("Verdana", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.bt2Ref.ImeMode = System.Windows.Forms.ImeMode.NoControl
-        Me.bt2Ref.Location = New System.Drawing.Point(389, 120)
-        Me.bt2Ref.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
-        Me.bt2Ref.Name = "bt2Ref"
-        Me.bt2Ref.Size = New System.Drawing.Size(113, 32)
-        Me.bt2Ref.TabIndex = 8
-        Me.bt2Ref.Text = "Non"
-        Me.bt2Ref.UseVisualStyleBackColor = True
+        Me.btNo.DialogResult = System.Windows.Forms.DialogResult.No
+        Me.btNo.FlatStyle = System.Windows.Forms.FlatStyle.System
+        Me.btNo.Font = New System.Drawing.Font("Verdana", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btNo.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.btNo.Location = New System.Drawing.Point(389, 120)
+        Me.btNo.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
+        Me.btNo.Name = "btNo"
+        Me.btNo.Size = New System.Drawing.Size(113, 32)
+        Me.btNo.TabIndex = 8
+        Me.btNo.Text = "Non"
+        Me.btNo.UseVisualStyleBackColor = True
         '
-        'bt1Ref
+        'btYes
         '
-        Me.bt1Ref.DialogResult = System.Windows.Forms.DialogResult.Yes
-        Me.bt1Ref.FlatStyle = System.Windows.Forms.FlatStyle.System
-        Me.bt1Ref.Font = New System.Drawing.Font("Verdana", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.bt1Ref.ImeMode = System.Windows.Forms.ImeMode.NoControl
-        Me.bt1Ref.Location = New System.Drawing.Point(225, 120)
-        Me.bt1Ref.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
-        Me.bt1Ref.Name = "bt1Ref"
-        Me.bt1Ref.Size = New System.Drawing.Size(113, 32)
-        Me.bt1Ref.TabIndex = 7
-        Me.bt1Ref.Text = "Oui"
-        Me.bt1Ref.UseVisualStyleBackColor = True
+        Me.btYes.DialogResult = System.Windows.Forms.DialogResult.Yes
+        Me.btYes.FlatStyle = System.Windows.Forms.FlatStyle.System
+        Me.btYes.Font = New System.Drawing.Font("Verdana", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btYes.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.btYes.Location = New System.Drawing.Point(225, 120)
+        Me.btYes.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
+        Me.btYes.Name = "btYes"
+        Me.btYes.Size = New System.Drawing.Size(113, 32)
+        Me.btYes.TabIndex = 7
+        Me.btYes.Text = "Oui"
+        Me.btYes.UseVisualStyleBackColor = True
         '
         'chkOnlyMyPoste
         '
@@ -103,8 +103,8 @@ Partial Class frmDelEtiqConfirm
         Me.Controls.Add(Me.chkOnlyMyPoste)
         Me.Controls.Add(Me.pbMessage)
         Me.Controls.Add(Me.lblMessage)
-        Me.Controls.Add(Me.bt2Ref)
-        Me.Controls.Add(Me.bt1Ref)
+        Me.Controls.Add(Me.btNo)
+        Me.Controls.Add(Me.btYes)
         Me.Font = New System.Drawing.Font("Verdana", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
         Me.Name = "frmDelEtiqConfirm"
@@ -116,7 +116,7 @@ Partial Class frmDelEtiqConfirm
     End Sub
     Friend WithEvents pbMessage As System.Windows.Forms.PictureBox
     Friend WithEvents lblMessage As System.Windows.Forms.Label
-    Friend WithEvents bt2Ref As System.Windows.Forms.Button
-    Friend WithEvents bt1Ref As System.Windows.Forms.Button
+    Friend WithEvents btNo As System.Windows.Forms.Button
+    Friend WithEvents btYes As System.Windows.Forms.Button
     Friend WithEvents chkOnlyMyPoste As System.Windows.Forms.CheckBox
 End Class

@@ -5,8 +5,8 @@ Public Class DelEtiqConfirmTests
 
     <Fact>
     Public Sub AnswersWithTheMessageOfEachKind()
-        For Each c In {(True, "bt1Ref", DialogResult.Yes, "Voulez-vous vider la liste des etiquettes colis à imprimer pour les magasins sélectionnés ?"),
-                       (False, "bt2Ref", DialogResult.No, "Voulez-vous vider la liste des etiquettes à imprimer pour les magasins sélectionnés ?")}
+        For Each c In {(True, "btYes", DialogResult.Yes, "Voulez-vous vider la liste des etiquettes colis à imprimer pour les magasins sélectionnés ?"),
+                       (False, "btNo", DialogResult.No, "Voulez-vous vider la liste des etiquettes à imprimer pour les magasins sélectionnés ?")}
             Using frm As New frmDelEtiqConfirm
                 Dim message As String = Nothing
                 OnShown(frm, c.Item2, Sub() message = Ctl(frm, "lblMessage").Text)
@@ -36,10 +36,10 @@ Public Class DelEtiqConfirmTests
             DeleteSetting("Syvoza", "frmDelEtiqConfirm")
         Catch ex As ArgumentException
         End Try
-        Assert.False(Answer("bt1Ref", True))
-        Assert.True(Answer("bt2Ref", False))
-        Assert.True(Answer("bt1Ref", False))
-        Assert.False(Answer("bt1Ref", False))
+        Assert.False(Answer("btYes", True))
+        Assert.True(Answer("btNo", False))
+        Assert.True(Answer("btYes", False))
+        Assert.False(Answer("btYes", False))
     End Sub
 
 End Class
